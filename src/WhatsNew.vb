@@ -1,0 +1,2 @@
+Public Class WhatsNew
+End Class
