@@ -112,7 +112,7 @@ Public Class Form1
         OpenFileDialog1.Filter = "All Files(*.*)|*.*|Applications(*.exe)|*.exe"
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             Try
-                Shell(OpenFileDialog1.FileName, AppWinStyle.MinimizedFocus)
+                Process.Start(New ProcessStartInfo(OpenFileDialog1.FileName) With {.WindowStyle = ProcessWindowStyle.Minimized})
                 Label7.Text = "0000"
                 PictureBox2.Image = My.Resources.blue_checkmark_icon
                 Label5.Text = "Success"
@@ -137,6 +137,7 @@ Public Class Form1
     ''' detail label is blanked.
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Label16.Text = "0000"
         Try
             Dim Drives As System.IO.DriveInfo
             Drives = My.Computer.FileSystem.GetDriveInfo(CStr(ComboBox2.SelectedItem))

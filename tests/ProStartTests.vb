@@ -86,6 +86,27 @@ Public Class ProStartTests
     End Sub
 
     <Fact>
+    Public Sub BrowseStartsTheChosenProgram()
+        Dim Main = Start("False")
+        Dim Chooser As New Timer With {.Interval = 200, .Enabled = True}
+        AddHandler Chooser.Tick, Sub()
+                                     Dim Dialog = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(Open) Open.Modal)
+                                     If Dialog Is Nothing Then Return
+                                     Chooser.Stop()
+                                     Dim Parts = Descendants(Dialog)
+                                     Parts.OfType(Of ComboBox).First(Function(Box) Box.DropDownStyle = ComboBoxStyle.DropDown).Text = "/bin/true"
+                                     Parts.OfType(Of Button).First(Function(Part) Part.Text.Replace("&", "") = "Open").PerformClick()
+                                 End Sub
+        Main.BrowseToolStripMenuItem.PerformClick()
+        Assert.True(Main.Label5.Visible)
+        Assert.Equal("Success", Main.Label5.Text)
+    End Sub
+
+    Private Function Descendants(ByVal Parent As Control) As IEnumerable(Of Control)
+        Return Parent.Controls.Cast(Of Control).SelectMany(Function(Child) {Child}.Concat(Descendants(Child)))
+    End Function
+
+    <Fact>
     Public Sub StatusTimersStopAtTheirLimits()
         Dim Main = Start("False")
         Main.Button1.PerformClick()
