@@ -35,7 +35,7 @@ Partial Class Form1
         Me.DriveInfoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.BrowseToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
-        Me.WhatsNewToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.NeedHelpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.WhatsNewToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator()
         Me.CheckForUpdatesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -166,7 +166,7 @@ Partial Class Form1
         '
         'ContextMenuStrip2
         '
-        Me.ContextMenuStrip2.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DriveInfoToolStripMenuItem, Me.BrowseToolStripMenuItem, Me.ToolStripSeparator1, Me.WhatsNewToolStripMenuItem, Me.WhatsNewToolStripMenuItem1, Me.ToolStripSeparator2, Me.CheckForUpdatesToolStripMenuItem, Me.ToolStripSeparator4, Me.OtherToolStripMenuItem, Me.ToolStripSeparator6, Me.ExitToolStripMenuItem})
+        Me.ContextMenuStrip2.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DriveInfoToolStripMenuItem, Me.BrowseToolStripMenuItem, Me.ToolStripSeparator1, Me.NeedHelpToolStripMenuItem, Me.WhatsNewToolStripMenuItem1, Me.ToolStripSeparator2, Me.CheckForUpdatesToolStripMenuItem, Me.ToolStripSeparator4, Me.OtherToolStripMenuItem, Me.ToolStripSeparator6, Me.ExitToolStripMenuItem})
         Me.ContextMenuStrip2.Name = "ContextMenuStrip2"
         Me.ContextMenuStrip2.Size = New System.Drawing.Size(183, 204)
         '
@@ -187,11 +187,11 @@ Partial Class Form1
         Me.ToolStripSeparator1.Name = "ToolStripSeparator1"
         Me.ToolStripSeparator1.Size = New System.Drawing.Size(179, 6)
         '
-        'WhatsNewToolStripMenuItem
+        'NeedHelpToolStripMenuItem
         '
-        Me.WhatsNewToolStripMenuItem.Name = "WhatsNewToolStripMenuItem"
-        Me.WhatsNewToolStripMenuItem.Size = New System.Drawing.Size(182, 22)
-        Me.WhatsNewToolStripMenuItem.Text = "Need Help?"
+        Me.NeedHelpToolStripMenuItem.Name = "NeedHelpToolStripMenuItem"
+        Me.NeedHelpToolStripMenuItem.Size = New System.Drawing.Size(182, 22)
+        Me.NeedHelpToolStripMenuItem.Text = "Need Help?"
         '
         'WhatsNewToolStripMenuItem1
         '
@@ -592,7 +592,7 @@ Partial Class Form1
     Friend WithEvents ContextMenuStrip2 As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents DriveInfoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents WhatsNewToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NeedHelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents WhatsNewToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents CheckForUpdatesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -233,7 +233,7 @@ Public Class Form1
     Private Sub WhatsNewToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WhatsNewToolStripMenuItem1.Click
         WhatsNew.Show()
     End Sub
-    Private Sub WhatsNewToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WhatsNewToolStripMenuItem.Click
+    Private Sub NeedHelpToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NeedHelpToolStripMenuItem.Click
         Help.Show()
     End Sub
     ''' <summary>

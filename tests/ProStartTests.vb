@@ -208,7 +208,7 @@ Public Class ProStartTests
     Public Sub WhatsNewAndHelpOpenFromTheMenu()
         Dim Main = Start("False")
         Main.WhatsNewToolStripMenuItem1.PerformClick()
-        Main.WhatsNewToolStripMenuItem.PerformClick()
+        Main.NeedHelpToolStripMenuItem.PerformClick()
         Assert.StartsWith("What's New", Application.OpenForms.OfType(Of WhatsNew).Single().TextBox1.Text)
         Assert.StartsWith("Type The Name", Application.OpenForms.OfType(Of Help).Single().TextBox1.Text)
     End Sub
