@@ -139,14 +139,14 @@ Public Class Form1
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Label16.Text = "0000"
         Try
-            Dim Drives As System.IO.DriveInfo
-            Drives = My.Computer.FileSystem.GetDriveInfo(CStr(ComboBox2.SelectedItem))
-            Label9.Text = "Drive: " & Drives.Name
-            Label10.Text = "Name: " & Drives.VolumeLabel
-            Label11.Text = "Free Space: " & Drives.AvailableFreeSpace.ToString() / 1000000000 & " GB"
-            Label12.Text = "Total Size: " & Drives.TotalSize.ToString() / 1000000000 & " GB"
-            Label13.Text = "Drive Format: " & Drives.DriveFormat
-            Label14.Text = "Drive Type: " & Drives.DriveType.ToString()
+            Dim Drive As System.IO.DriveInfo
+            Drive = My.Computer.FileSystem.GetDriveInfo(ComboBox2.SelectedItem)
+            Label9.Text = "Drive: " & Drive.Name
+            Label10.Text = "Name: " & Drive.VolumeLabel
+            Label11.Text = "Free Space: " & Drive.AvailableFreeSpace / 1000000000 & " GB"
+            Label12.Text = "Total Size: " & Drive.TotalSize / 1000000000 & " GB"
+            Label13.Text = "Drive Format: " & Drive.DriveFormat
+            Label14.Text = "Drive Type: " & Drive.DriveType.ToString()
             Label15.Text = "Success"
             PictureBox3.Image = My.Resources.blue_checkmark_icon
             Label15.Visible = True
