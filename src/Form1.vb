@@ -23,8 +23,8 @@ Public Class Form1
                 Updater.Button1.PerformClick()
             End If
             UOS.Enabled = True
-            For Each SHISTORY As String In My.Settings.SHISTORY
-                ComboBox1.Items.Add(SHISTORY)
+            For Each Entry As String In My.Settings.SHISTORY
+                ComboBox1.Items.Add(Entry)
             Next
         Catch ex As Exception
             ProStartError.TextBox1.Text = "There Was An Error While Trying To Load Fabrikam Pro-Start. Please Try Again Later."
